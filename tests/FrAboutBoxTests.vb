@@ -1,0 +1,20 @@
+Public Class FrAboutBoxTests
+
+    <Fact>
+    Public Sub AboutShowsTheProductNameAndVersion()
+        Dim home = Ui.Home()
+        Dim product As String = Nothing, version As String = Nothing
+
+        home.ToolStripMenuItem1.PerformClick()
+        Application.DoEvents()
+        Dim about = Application.OpenForms.OfType(Of QuanoVex.frAboutBox).Single()
+        product = about.LabelProductName.Text
+        version = about.LabelVersion.Text
+        about.OKButton.PerformClick()
+
+        Assert.Equal("About QuanoVex", about.Text)
+        Assert.Equal("QuanoVex", product)
+        Assert.Contains(GetType(QuanoVex.frHome).Assembly.GetName().Version.ToString, version)
+        Assert.Empty(Application.OpenForms.OfType(Of QuanoVex.frAboutBox))
+    End Sub
+End Class
