@@ -12,7 +12,8 @@ Friend Module Ui
         Return form
     End Function
 
-    ' Runs act; each form that opens meanwhile is handed once to reply, the newest first. Returns their captions.
+    ' Runs act; each form that opens meanwhile is handed once to reply, the newest first.
+    ' Returns their captions.
     Friend Function Answer(act As Action, reply As Action(Of Form)) As List(Of String)
         Dim captions As New List(Of String)
         Dim seen = Application.OpenForms.Cast(Of Form).ToList()
