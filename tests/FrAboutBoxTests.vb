@@ -3,13 +3,12 @@ Public Class FrAboutBoxTests
     <Fact>
     Public Sub AboutShowsTheProductNameAndVersion()
         Dim home = Ui.Home()
-        Dim product As String = Nothing, version As String = Nothing
 
         home.ToolStripMenuItem1.PerformClick()
         Application.DoEvents()
         Dim about = Application.OpenForms.OfType(Of QuanoVex.frAboutBox).Single()
-        product = about.LabelProductName.Text
-        version = about.LabelVersion.Text
+        Dim product = about.LabelProductName.Text
+        Dim version = about.LabelVersion.Text
         about.OKButton.PerformClick()
 
         Assert.Equal("About QuanoVex", about.Text)
