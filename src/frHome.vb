@@ -191,20 +191,18 @@ Public Class frHome
         Dim FileCfg As String
 
         FileCfg = My.Application.Info.DirectoryPath & "\ixrouter.conf"
-        ' CreateTextFile shows its own error and returns normally, so the copy below runs even if
-        ' writing failed.
-        CreateTextFile(SourceFile, FileCfg)
+        ' CreateTextFile and MakeUSB show their own error and return False: nothing is copied when
+        ' writing failed, and a failed copy is not reported as generated.
+        If Not CreateTextFile(SourceFile, FileCfg) Then Exit Sub
 
-        MakeUSB(LabelPathUSB.Text, FileCfg)
-
-        MsgBox("File Generated", MsgBoxStyle.Information, "Info")
+        If MakeUSB(LabelPathUSB.Text, FileCfg) Then MsgBox("File Generated", MsgBoxStyle.Information, "Info")
 
         'cancellare file conf dopo copia su USB
         File.Delete(FileCfg)
 
     End Sub
     'Crea il file di testo con le righe della lista
-    Public Sub CreateTextFile(strings As List(Of String), filePath As String)
+    Public Function CreateTextFile(strings As List(Of String), filePath As String) As Boolean
         ' Create (and immediately set for disposal) a StreamWriter
         Try
             ' This StreamWriter constructor overwrites any existing file and writes UTF-8 without
@@ -218,23 +216,31 @@ Public Class frHome
                     sw.WriteLine(line)
                 Next
             End Using
+            Return True
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return False
         End Try
 
-    End Sub
+    End Function
 
     '_______________________________________________________________________________________
-    Private Sub MakeUSB(ByVal percorsoCartellaUSB As String, ByVal percorsofileixrouter As String)
-        If Directory.GetFiles(percorsoCartellaUSB).Length = 0 Then
-            ' Overwrite is True, so an existing ixrouter.conf on the drive is replaced.
-            ' Directory.GetFiles throws if the selected folder no longer exists, for example when
-            ' the drive was removed.
-            File.Copy(percorsofileixrouter, Path.Combine(percorsoCartellaUSB, "ixrouter.conf"), True)
-        Else
-            File.Copy(percorsofileixrouter, Path.Combine(percorsoCartellaUSB, "ixrouter.conf"), True)
-        End If
-    End Sub
+    Private Function MakeUSB(ByVal percorsoCartellaUSB As String, ByVal percorsofileixrouter As String) As Boolean
+        Try
+            If Directory.GetFiles(percorsoCartellaUSB).Length = 0 Then
+                ' Overwrite is True, so an existing ixrouter.conf on the drive is replaced.
+                ' If the selected folder no longer exists (the drive was removed), or the drive is
+                ' read-only or full, the error is shown and False returned.
+                File.Copy(percorsofileixrouter, Path.Combine(percorsoCartellaUSB, "ixrouter.conf"), True)
+            Else
+                File.Copy(percorsofileixrouter, Path.Combine(percorsoCartellaUSB, "ixrouter.conf"), True)
+            End If
+            Return True
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Return False
+        End Try
+    End Function
     Private Sub btnScanWiFi_Click(sender As Object, e As EventArgs) Handles ButtonSearchWifi.Click
 
         DialogWiFi.ShowDialog()

@@ -113,6 +113,31 @@ Public Class FrHomeTests
         Assert.Empty(Directory.GetFiles(usb))
     End Sub
 
+    <Fact>
+    Public Sub GenerateShowsTheErrorAndReportsNothingWhenWritingOrCopyingFails()
+        Dim home = Ui.Home()
+        home.RadioButtonWired.Checked = True
+        home.RadioButtonDHCP.Checked = True
+
+        ' The USB folder was removed after it was selected.
+        Dim usb = NewFolder()
+        home.LabelPathUSB.Text = usb
+        Directory.Delete(usb)
+        Assert.Equal({"QuanoVex"}, Answer(Sub() home.ButtonGenerateFile.PerformClick(), CloseIt()))
+        Assert.False(File.Exists(WorkingCopy))
+
+        ' The working copy beside the program cannot be written.
+        usb = NewFolder()
+        home.LabelPathUSB.Text = usb
+        Directory.CreateDirectory(WorkingCopy)
+        Try
+            Assert.Equal({"QuanoVex"}, Answer(Sub() home.ButtonGenerateFile.PerformClick(), CloseIt()))
+        Finally
+            Directory.Delete(WorkingCopy)
+        End Try
+        Assert.Empty(Directory.GetFiles(usb))
+    End Sub
+
     Private Shared Function NewFolder() As String
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
