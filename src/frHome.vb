@@ -254,9 +254,8 @@ Public Class frHome
 
         ' If the user has selected the root folder
         If dlg.ShowDialog() = DialogResult.OK Then
-            ' Store in our variable the selected folder
-            Dim selectedFolder As String = dlg.SelectedPath()
-            LabelPathUSB.Text = selectedFolder
+            ' Show the selected folder
+            LabelPathUSB.Text = dlg.SelectedPath
         End If
     End Sub
 
@@ -303,25 +302,19 @@ Public Class frHome
 
         ' Warning PathUSB Empty  
         If LabelPathUSB.Text = "" Then
-            Dim notexit As String
-            notexit = "Select USB Path"
-            MsgBox(notexit, MsgBoxStyle.Critical, "Warning")
+            MsgBox("Select USB Path", MsgBoxStyle.Critical, "Warning")
             Exit Sub
         End If
 
         ' Warning SSID empty  if WiFi Checked
         If RadioButtonWiFi.Checked And TextBox_SSID.Text = "" Then
-            Dim empty As String
-            empty = "SSID empty"
-            MsgBox(empty, MsgBoxStyle.Critical, "Warning")
+            MsgBox("SSID empty", MsgBoxStyle.Critical, "Warning")
             Exit Sub
         End If
 
         ' Warning choice DHCP or Static false both
         If RadioButtonDHCP.Checked = False And RadioButtonSTATIC.Checked = False Then
-            Dim selectif As String
-            selectif = "Please select Static IP address or DHCP"
-            MsgBox(selectif, MsgBoxStyle.Critical, "Warning")
+            MsgBox("Please select Static IP address or DHCP", MsgBoxStyle.Critical, "Warning")
             Exit Sub
         End If
         'Execute Generate
