@@ -241,7 +241,7 @@ Public Class frHome
             Return False
         End Try
     End Function
-    Private Sub btnScanWiFi_Click(sender As Object, e As EventArgs) Handles ButtonSearchWifi.Click
+    Private Sub ButtonSearchWifi_Click(sender As Object, e As EventArgs) Handles ButtonSearchWifi.Click
 
         DialogWiFi.ShowDialog()
     End Sub
